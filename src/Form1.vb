@@ -75,7 +75,7 @@ Public Class Form1
         ' CInt throws on text that is not a number. A count of 0 or less skips the loop and
         ' reports only timer overhead.
         For i = 1 To CInt(Me.txtNumOps.Text)
-            Result = cContents.IndexOf("the end") > 0
+            Result = cContents.IndexOf("the end") >= 0
             ' Writing to the text box on every pass falls inside the timed section and counts
             ' toward the result.
             Me.txtResults.Text = Result.ToString
