@@ -116,7 +116,8 @@ Public Class Form1
         Dim Result
         For i = 1 To CInt(Me.txtNumOps.Text)
             Result = cContents.IndexOf("the end")
-            Me.txtResults.Text = cContents.Substring(Result, 20)
+            ' A missing phrase shows nothing, and one near the end of the text shows what follows it.
+            Me.txtResults.Text = If(Result >= 0, cContents.Substring(Result, Math.Min(20, cContents.Length - Result)), "")
         Next i
         RecordEndTime()
         ReportElapsedTime()
@@ -126,7 +127,7 @@ Public Class Form1
         RecordBeginTime()
         Dim Result As Integer = 0, j As Integer = 0
         For j = 1 To CInt(Me.txtNumOps.Text)
-            Result += Occurs("Russia", cContents)
+            Result = Occurs("Russia", cContents)
             Result += Occurs("Anna", cContents)
             Result += Occurs("Czar", cContents)
             Result += Occurs("windows", cContents)

@@ -51,11 +51,13 @@ Public Class Form1Tests
     <Fact>
     Public Sub TwentyCharsBeginningAtTheEnd()
         Assert.Equal("the end of it all, a", Run("We reach the end of it all, at last", Function(f) f.Button5, 1))
+        Assert.Equal("the end.", Run("We reach the end.", Function(f) f.Button5, 1))
+        Assert.Equal("", Run("No ending here", Function(f) f.Button5, 1))
     End Sub
 
     <Fact>
-    Public Sub FiveWordsOccurAddsUpOverTheOps()
-        Assert.Equal("10", Run("Russia Anna Czar windows pentium Windows Pentium", Function(f) f.Button6, 2))
+    Public Sub FiveWordsOccurCountsOnePass()
+        Assert.Equal("5", Run("Russia Anna Czar windows pentium Windows Pentium", Function(f) f.Button6, 2))
     End Sub
 
     <Fact>
